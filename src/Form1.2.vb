@@ -40,6 +40,31 @@ Partial Public Class Form1
     Private Const WM_KEYDOWN As Integer = &H100
     Private Const WM_KEYUP As Integer = &H101
     Private Const VK_Return As Integer = &HD
+    Private Const WM_COMMAND As Integer = &H111
+    Private Const EM_GETLINECOUNT As Integer = &HBA
+    Private Const EM_GETLINE As Integer = &HC4
+    Private Const LB_SETCURSEL As Integer = &H186
+    Private Const LB_FINDSTRINGEXACT As Integer = &H1A2
+    Private Const LB_ERR As Integer = -1
+    Private Const ChatRoomClass As String = "ChatRoomWindow"
+    Private Const SplitterClass As String = "SplitterPane"
+    Private Const SplitterIndex As Integer = 1
+    Private Const ChatTextClass As String = "RichEditBox"
+    Private Const ReadTextIndex As Integer = 1
+    Private Const SendTextIndex As Integer = 2
+    Private Const UserListClass As String = "UserListBox"
+    Private Const UserListIndex As Integer = 1
+    Private Const StringBufferLength As Integer = 255
+    ' The room window's menu commands, sent as WM_COMMAND.
+    Private Const RoomCmdBounce As Integer = 40001
+    Private Const RoomCmdRedDot As Integer = 40002
+    Private Const RoomCmdEnableJoin As Integer = 40003
+    Private Const RoomCmdLockMic As Integer = 40004
+    Private Const RoomCmdUnlockMic As Integer = 40005
+    Private Const RoomCmdRemoveAllHands As Integer = 40006
+    Private Const RoomCmdRemoveAllMics As Integer = 40007
+    Private Const RoomCmdGiveMicsToAll As Integer = 40008
+    Private Const RoomCmdAdminConsole As Integer = 40009
 #End Region
 #End Region
 
