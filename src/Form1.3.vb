@@ -75,7 +75,7 @@ Partial Public Class Form1
         saveWriter.Close()
         saveWriter.Dispose()
     End Sub
-    Private Sub TextBox23_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox23_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox23.TextChanged
     End Sub
     Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
         Dim fLocation As String = My.Application.Info.DirectoryPath & "\Files\scroller.txt"

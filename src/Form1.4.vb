@@ -76,7 +76,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PictureBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click
         ColorDialog1.Color = PictureBox13.BackColor
         If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PictureBox13.BackColor = ColorDialog1.Color
@@ -92,7 +92,7 @@ Partial Public Class Form1
     ''' text box still adds an empty line. The text is copied at this moment, so later edits to a
     ''' text box show up only after the next rebuild.
     ''' </summary>
-    Private Sub CheckBox36_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox36_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox36.CheckedChanged
         ListBox25.Items.Clear()
         If CheckBox24.Checked = True Then
             ListBox25.Items.Add(TextBox33.Text)
@@ -117,7 +117,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox24_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox24_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox24.CheckedChanged
         ListBox25.Items.Clear()
         If CheckBox24.Checked = True Then
             ListBox25.Items.Add(TextBox33.Text)
@@ -142,7 +142,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox25_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox25_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox25.CheckedChanged
         ListBox25.Items.Clear()
         If CheckBox24.Checked = True Then
             ListBox25.Items.Add(TextBox33.Text)
@@ -167,7 +167,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox26_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox26_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox26.CheckedChanged
         ListBox25.Items.Clear()
         If CheckBox24.Checked = True Then
             ListBox25.Items.Add(TextBox33.Text)
@@ -192,7 +192,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox27_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox27_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox27.CheckedChanged
         ListBox25.Items.Clear()
         If CheckBox24.Checked = True Then
             ListBox25.Items.Add(TextBox33.Text)
@@ -217,7 +217,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox28_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox28_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox28.CheckedChanged
         ListBox25.Items.Clear()
         If CheckBox24.Checked = True Then
             ListBox25.Items.Add(TextBox33.Text)
@@ -267,7 +267,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox37_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox37_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox37.CheckedChanged
         ListBox25.Items.Clear()
         If CheckBox24.Checked = True Then
             ListBox25.Items.Add(TextBox33.Text)
@@ -292,7 +292,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button68.Click
         ' Clearing the selection first means ListBox3.Text does not depend on a stale selection
         ' while the items are written.
         ListBox3.SelectedIndex = -1
@@ -339,7 +339,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Builds a 1-based numbered list and copies it to the clipboard.
     ''' </summary>
-    Private Sub Button70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button70.Click
         TextBox39.Text = ""
         For i As Integer = 0 To ListBox3.Items.Count - 1
             ' Selecting each row makes ListBox3.Text return that item. After the loop the last row
@@ -361,11 +361,11 @@ Partial Public Class Form1
         TextBox39.Copy()
     End Sub
 
-    Private Sub ListBox26_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox26_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox26.SelectedIndexChanged
 
     End Sub
 
-    Private Sub ListBox26_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox26_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox26.MouseDoubleClick
         ' Both lists are cleared first, so a missing file leaves its list empty rather than
         ' showing the previous playlist.
         ListBox3.Items.Clear()
@@ -408,12 +408,12 @@ Partial Public Class Form1
     ''' <summary>
     ''' Clears only the on-screen lists; no saved file is touched.
     ''' </summary>
-    Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button69.Click
         ListBox3.Items.Clear()
         ListBox4.Items.Clear()
     End Sub
 
-    Private Sub Button71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button71.Click
         ' Removes the selected name from the index only. Its m.txt and ml.txt files stay on disk.
         If ListBox26.SelectedIndex <> -1 Then
             ListBox26.Items.RemoveAt(ListBox26.SelectedIndex)
@@ -427,7 +427,7 @@ Partial Public Class Form1
         objWriter.Dispose()
     End Sub
 
-    Private Sub Button72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button72.Click
         Dim writer As New System.IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\listlink.txt")
         ' Write adds no trailing newline and replaces any earlier contents of listlink.txt.
         writer.Write(TextBox41.Text)
