@@ -9,7 +9,7 @@ Public Class Bot
     Implements IDisposable
 
     Public ReadOnly Room As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-    Public ReadOnly Form As Form1
+    Public Form As Form1
     Public Shared ReadOnly FilesDir As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Files")
     Private ReadOnly saved As New Dictionary(Of String, String)
 
@@ -23,9 +23,19 @@ Public Class Bot
         For Each f In Directory.GetFiles(FilesDir)
             saved(f) = File.ReadAllText(f)
         Next
+        Start()
+    End Sub
+
+    Private Sub Start()
         Paltalk_Bot.My.MyProject.Forms.Form1 = Nothing
         Form = Paltalk_Bot.My.MyProject.Forms.Form1
         Form.Show()
+    End Sub
+
+    ''' <summary>Closes the program and starts it again on the same room.</summary>
+    Public Sub Restart()
+        Form.Close()
+        Start()
     End Sub
 
     ''' <summary>Appends lines to the room's chat, as users in the room post them.</summary>
