@@ -379,6 +379,7 @@ Partial Public Class Form1
             Else
                 Dim I As String
                 Dim Z As Integer
+                songsfound.Text = ""
                 For Z = 0 To ListBox3.Items.Count - 1
                     I = (ListBox3.Items(Z))
                     ' InStr returns the 1-based position or 0, so any nonzero result counts as a
