@@ -115,4 +115,132 @@ Public Class TickJobsTests
             Assert.Equal({"Bot: No Song under that number!"}, bot.Tick("Ann: req! 4"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AnnouncerPostsEveryDelayOneOrRotating()
+        Using bot As New Bot()
+            Dim f = bot.Form
+            f.ListBox6.Items.Add("two")
+            f.AnsDelay.Text = "2"
+            f.CheckBox1.Checked = True
+            Assert.Equal({"Bot: Be nice and have fun in the room."}, bot.Chat())
+            Assert.Empty(bot.Tick())
+            Assert.Equal({"Bot: Be nice and have fun in the room."}, bot.Tick())
+            f.RadioButton6.Checked = True
+            bot.Tick()
+            Assert.Equal({"Bot: two"}, bot.Tick())
+            bot.Tick()
+            Assert.Equal({"Bot: Be nice and have fun in the room."}, bot.Tick())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RecorderLogsEachNewLineOnce()
+        Using bot As New Bot()
+            Dim f = bot.Form
+            f.CheckBox5.Checked = True
+            bot.Tick("Ann: hi")
+            bot.Tick()
+            bot.Tick("*** Bob has joined the room.")
+            Assert.Equal({"Ann: hi", "*** Bob has joined the room."}, f.ListBox10.Items.Cast(Of String)())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ResponderAnswersAWholeKeyword()
+        Using bot As New Bot()
+            Dim f = bot.Form
+            f.ListBox7.Items.AddRange({"bye", "hello"})
+            f.ListBox8.Items.AddRange({"See you!", "Hi there!"})
+            f.CheckBox2.Checked = True
+            Assert.Equal({"Bot: Hi there!"}, bot.Tick("Ann: HELLO"))
+            Assert.Empty(bot.Tick("Ann: hello all"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SwearBotWarnsFirstThenBouncesOrRedDots()
+        Using bot As New Bot()
+            Dim f = bot.Form
+            f.ListBox9.Items.Add("darn")
+            f.TextBox17.Text = "sn% mind your words"
+            f.CheckBox6.Checked = True
+            Assert.Equal({"*** Bob was red-dotted by Bot.", "Bot: Redot For Swearing"}, bot.Tick("Bob: oh DARN it"))
+            f.CheckBox13.Checked = True
+            f.RadioButton1.Checked = True
+            Assert.Equal({"Bot: Ann mind your words"}, bot.Tick("Ann: darn"))
+            Assert.Equal({"*** Ann was bounced from the room by Bot.", "Bot: Bounce For Swearing"}, bot.Tick("ann: darn again"))
+            Assert.Equal({"Bot: Nick Not Found!"}, bot.Tick("ann: darn"))
+            Assert.Empty(bot.Tick("Bob: fine"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ScrollerPostsTheNextEntryEveryTextBox23Ticks()
+        Using bot As New Bot()
+            Dim f = bot.Form
+            f.TextBox33.Text = "first"
+            f.TextBox34.Text = "second"
+            f.CheckBox24.Checked = True
+            f.CheckBox25.Checked = True
+            f.TextBox23.Text = "2"
+            f.CheckBox36.Checked = True
+            Assert.Empty(bot.Tick())
+            Assert.Equal({"Bot: first"}, bot.Tick())
+            bot.Tick()
+            Assert.Equal({"Bot: second"}, bot.Tick())
+            bot.Tick()
+            Assert.Equal({"Bot: first"}, bot.Tick())
+        End Using
+    End Sub
+
+    ''' <summary>Saves a question set through the trivia editor: question, answer and hint in threes.</summary>
+    Friend Shared Sub SaveSet(ByVal bot As Bot, ByVal name As String, ByVal ParamArray qah() As String)
+        Dim f = bot.Form
+        f.ListBox19.Items.Clear()
+        f.ListBox20.Items.Clear()
+        f.ListBox21.Items.Clear()
+        For i As Integer = 0 To qah.Length - 1 Step 3
+            f.TextBox26.Text = qah(i)
+            f.TextBox27.Text = qah(i + 1)
+            f.TextBox28.Text = qah(i + 2)
+            bot.Click(f.Button58)
+        Next
+        f.TextBox31.Text = name
+        bot.Click(f.Button60)
+    End Sub
+
+    <Fact>
+    Public Sub TriviaScoresAnswersEndsTheGameAndStartsTheNext()
+        Using bot As New Bot()
+            Dim f = bot.Form
+            SaveSet(bot, "one", "Q1", "a1", "h1", "Q2", "a2", "")
+            SaveSet(bot, "two", "T1", "t1", "")
+            f.ListBox5.Items.Add("Ann")
+            f.TextBox32.Text = "sn% has pt%"
+            f.TextBox29.Text = "us% wins with pt%"
+            f.TextBox30.Text = "us% has pt% points"
+            f.CheckBox15.Checked = True
+            f.ListBox24.SelectedIndex = 0
+            bot.DoubleClick(f.ListBox24)
+            Assert.Equal({"Bot: Q1"}, bot.Chat())
+            Assert.Equal({"Bot: The Hint is: h1"}, bot.Tick("Bob: HINT!"))
+            Assert.Equal({"Bot: Q1"}, bot.Tick("Bob: question!"))
+            Assert.Equal({"Bot: Bob has 1", "Bot: Q2"}, bot.Tick("Bob: A1"))
+            Assert.Equal({"Bot: The Hint is: none"}, bot.Tick("Bob: hint!"))
+            Assert.Equal({"Bot: Bob has 2", "Bot: Game Over", "Bot: Bob wins with 2", "Bot: New Game: one Questions.", "Bot: Q1"}, bot.Tick("Bob: a2"))
+            Assert.Equal({"Bot: Ann has 1", "Bot: Q2"}, bot.Tick("Ann: a1"))
+            Assert.Equal({"Bot: Bob is on top with 2 points."}, bot.Tick("Ann: top!"))
+            Assert.Equal({"Bot: Ann has 1 points"}, bot.Tick("Bob: points! Ann"))
+            f.RadioButton4.Checked = True
+            f.CheckBox16.Checked = True
+            Assert.Equal({"Bot: Ann has 2", "Bot: Game Over", "Bot: Bob wins with 2", "Bot: New Game: two Questions.", "Bot: T1"}, bot.Tick("Ann: a2"))
+            Assert.Equal(0, f.ListBox22.Items.Count)
+            Assert.Equal({"Bot: Trivia was turn off by Ann"}, bot.Tick("Ann: trivia off"))
+            Assert.Empty(bot.Tick("Bob: hint!"))
+            Assert.Empty(bot.Tick("Bob: trivia on"))
+            Assert.Equal({"Bot: Trivia was turn on by Ann"}, bot.Tick("Ann: trivia on"))
+            Assert.True(f.RadioButton3.Checked)
+        End Using
+    End Sub
 End Class
