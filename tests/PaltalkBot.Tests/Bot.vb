@@ -73,20 +73,20 @@ Public Class Bot
 
     ''' <summary>
     ''' Answers the next modal dialog (message box, colour or file dialog): types text into its first
-    ''' text field when given, then clicks the named button. Gives the dialog's title once closed.
+    ''' editable text field when given, then clicks the named button. Gives the dialog's title once closed.
     ''' </summary>
     Public Function Answer(ByVal button As String, ByVal action As Action, Optional ByVal text As String = Nothing) As String
         Dim title As String = Nothing
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
-                For Each f As Form In Application.OpenForms
-                    If f.Modal Then
+                For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                    Dim target As Button = If(f.Modal, Find(Of Button)(f, Function(b) b.Text.Replace("&", "") = button), Nothing)
+                    If target IsNot Nothing Then
                         timer.Stop()
                         title = f.Text
-                        If text IsNot Nothing Then Find(Of Control)(f, Function(c) TypeOf c Is ComboBox OrElse TypeOf c Is TextBox).Text = text
-                        Find(Of Button)(f, Function(b) b.Text.Replace("&", "") = button).PerformClick()
-                        Exit For
+                        If text IsNot Nothing Then Find(Of Control)(f, Function(c) TypeOf c Is TextBox OrElse TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown).Text = text
+                        target.PerformClick()
                     End If
                 Next
             End Sub
