@@ -106,11 +106,13 @@ Public Class HandlersTests
     End Sub
 
     <Fact>
-    Public Sub ColourBoxOpensTheColourDialog()
+    Public Sub ColourBoxesOpenTheColourDialog()
         Using bot As New Bot()
             Dim f = bot.Form
-            Assert.NotNull(bot.Answer("OK", Sub() bot.Click(f.PictureBox13)))
-            Assert.Equal(f.ColorDialog1.Color.ToArgb(), f.PictureBox13.BackColor.ToArgb())
+            For Each box In {f.PictureBox1, f.PictureBox13}
+                Assert.NotNull(bot.Answer("OK", Sub() bot.Click(box)))
+                Assert.Equal(f.ColorDialog1.Color.ToArgb(), box.BackColor.ToArgb())
+            Next
         End Using
     End Sub
 End Class
