@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The program as a user has it: Form1 (the default instance, as Form2 reads it) shown on a room
 ''' of the chat client's stand-in (stubs/user32) in a folder of its own. Files\ is put back as it
