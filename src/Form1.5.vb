@@ -55,10 +55,11 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' Selects the nick in the room's user list; False when the nick is not in it.
+    ''' Selects the nick in the room's user list; False when the nick (or the room) is not there.
     ''' </summary>
     Private Function HighlightNic(ByVal nick As String) As Boolean
         Dim ListHnd As IntPtr = SubFormHndByClassNameWithMWClassWithPartialMWCaption(ChatRoomClass, CtrlRoomSelector1.RoomName, UserListClass, UserListIndex)
+        If ListHnd = IntPtr.Zero Then Return False
         Dim index As Integer = SendMessage(ListHnd, LB_FINDSTRINGEXACT, -1, nick)
         If index = LB_ERR Then Return False
         SendMessage(ListHnd, LB_SETCURSEL, index, 0)
