@@ -270,11 +270,13 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Clearing the URL stops the current song. Selecting index 0 then loads and announces the
-    ''' first song through ListBox3_SelectedIndexChanged.
+    ''' first song through ListBox3_SelectedIndexChanged, which is called directly when the first
+    ''' song is already selected. An empty list only stops.
     ''' </summary>
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         AxWindowsMediaPlayer1.URL = ""
-        ListBox3.SelectedIndex = 0
+        If ListBox3.SelectedIndex = 0 Then ListBox3_SelectedIndexChanged(ListBox3, EventArgs.Empty)
+        If ListBox3.Items.Count > 0 Then ListBox3.SelectedIndex = 0
 
     End Sub
 
@@ -337,7 +339,7 @@ Partial Public Class Form1
         If AxWindowsMediaPlayer1.playState = WMPLib.WMPPlayState.wmppsPlaying Then
             AxWindowsMediaPlayer1.Ctlcontrols.pause()
         Else
-            AxWindowsMediaPlayer1.URL = ListBox3.SelectedItem
+            AxWindowsMediaPlayer1.URL = ListBox4.SelectedItem
         End If
     End Sub
 

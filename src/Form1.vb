@@ -314,7 +314,8 @@ Partial Public Class Form1
                     I = LCase(ListBox5.Items(Z))
                     If I = x Then
                         AxWindowsMediaPlayer1.URL = ""
-                        ListBox3.SelectedIndex = 0
+                        If ListBox3.SelectedIndex = 0 Then ListBox3_SelectedIndexChanged(ListBox3, EventArgs.Empty)
+                        If ListBox3.Items.Count > 0 Then ListBox3.SelectedIndex = 0
                     End If
                 Next
             End If
@@ -388,7 +389,7 @@ Partial Public Class Form1
 
                         ' Numbers shown are 1-based so they can be sent back as a request. For
                         ' example, a match at index 2 is listed as "3: name".
-                        songsfound.Text = songsfound.Text & " " & ListBox3.FindString(I) + 1 & ":" & " " & I
+                        songsfound.Text = songsfound.Text & " " & Z + 1 & ":" & " " & I
                     End If
                 Next
                 ChatRTB1.Text = "Songs Found:" & songsfound.Text
@@ -412,9 +413,9 @@ Partial Public Class Form1
                             Do Until s = ListBox5.Items.Count
                                 If tbNic.Text.ToUpper = ListBox5.Items(s).ToUpper Then
                                     ' Requests arrive 1-based, so "5" becomes index 4. Numbers at
-                                    ' or past the playlist count are refused.
+                                    ' or past the playlist count, and 0, are refused.
                                     req.Text = CInt(req.Text) - 1
-                                    If Val(req.Text) >= ListBox3.Items.Count Then
+                                    If Val(req.Text) >= ListBox3.Items.Count Or Val(req.Text) < 0 Then
                                         BotMsgC.Text = "No Song under that number!"
                                         Call SendChatM()
                                     Else
@@ -435,7 +436,7 @@ Partial Public Class Form1
                         End If
                     Else
                         req.Text = CInt(req.Text) - 1
-                        If Val(req.Text) >= ListBox3.Items.Count Then
+                        If Val(req.Text) >= ListBox3.Items.Count Or Val(req.Text) < 0 Then
                             BotMsgC.Text = "No Song under that number!"
                             Call SendChatM()
                         Else

@@ -121,6 +121,7 @@ Public Class ButtonJobsTests
             Dim player = f.AxWindowsMediaPlayer1
             Dim song As String = Path.Combine(bot.Room, "a.mp3")
             File.WriteAllText(song, "")
+            bot.Click(f.Button14)
             bot.Answer("Open", Sub() bot.Click(f.Play), song)
             f.ListBox3.Items.AddRange({"b.mp3", "c.mp3"})
             f.ListBox4.Items.AddRange({"/m/b.mp3", "/m/c.mp3"})
@@ -138,6 +139,9 @@ Public Class ButtonJobsTests
             f.ListBox3.SelectedIndex = 2
             bot.Click(f.Button14)
             Assert.Equal(song, player.URL)
+            bot.Click(f.Button14)
+            Assert.Equal({"Bot: Playing a", "Bot: Playing a"}, bot.Chat().Skip(bot.Chat().Length - 2))
+            Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, player.playState)
             f.ListBox3.SelectedIndex = 2
             player.Ctlcontrols.stop()
             bot.Click(f.Button12)

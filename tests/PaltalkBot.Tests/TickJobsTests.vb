@@ -83,6 +83,10 @@ Public Class TickJobsTests
             bot.Tick("Ann: next")
             Assert.Equal({"Bot: Now: a"}, bot.Tick("Ann: stop"))
             Assert.Equal("/m/a.mp3", player.URL)
+            Assert.Equal({"Bot: Now: a"}, bot.Tick("Ann: stop"))
+            Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, player.playState)
+            f.ListBox3.Items.Clear()
+            Assert.Empty(bot.Tick("Ann: stop"))
         End Using
     End Sub
 
@@ -109,6 +113,7 @@ Public Class TickJobsTests
             f.CheckBox9.Checked = True
             Assert.Equal({"Bot: Now: b", "Bot: Request accepted."}, bot.Tick("Bob: req! 2"))
             Assert.Equal({"Bot: No Song under that number!"}, bot.Tick("Bob: req! 4"))
+            Assert.Equal({"Bot: No Song under that number!"}, bot.Tick("Bob: req! 0"))
             f.CheckBox10.Checked = True
             Assert.Equal({"Bot: Request are only aloud by Admins Right now."}, bot.Tick("Bob: req! 3"))
             Assert.Equal({"Bot: Now: c", "Bot: Request accepted."}, bot.Tick("ann: req! 3"))
