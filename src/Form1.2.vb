@@ -662,7 +662,7 @@ Partial Public Class Form1
 
             'Now that we have read all the contents of the textfile
             'We will put the contents in our Listbox
-            Dim sArray() As String = strFileContents.Split(Convert.ToChar(vbLf))
+            Dim sArray() As String = strFileContents.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
 
             For i As Integer = 0 To sArray.GetUpperBound(0)
                 ListBox10.Items.Add(sArray(i))

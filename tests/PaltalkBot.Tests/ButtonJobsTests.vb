@@ -63,14 +63,15 @@ Public Class ButtonJobsTests
             f.ListBox10.Items.AddRange({"Ann: hi", "Bob: yo"})
             bot.Answer("Save", Sub() bot.Click(f.Button29), log)
             Assert.Equal({"Ann: hi", "Bob: yo"}, File.ReadAllLines(log))
+            File.WriteAllText(log, "Ann: hi" & vbCrLf & "Bob: yo" & vbCrLf)
             bot.Answer("Open", Sub() bot.Click(f.Button32), log)
-            Assert.Equal({"Ann: hi", "Bob: yo", ""}, Items(f.ListBox10))
+            Assert.Equal({"Ann: hi", "Bob: yo"}, Items(f.ListBox10))
             f.TextBox13.Text = "ANN"
             bot.Click(f.Button31)
             Assert.Equal({"Ann: hi"}, Items(f.ListBox17))
             f.ListBox10.SelectedIndex = 0
             bot.Click(f.Button30)
-            Assert.Equal({"Bob: yo", ""}, Items(f.ListBox10))
+            Assert.Equal({"Bob: yo"}, Items(f.ListBox10))
         End Using
     End Sub
 
