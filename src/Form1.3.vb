@@ -166,14 +166,12 @@ Partial Public Class Form1
         TextBox25.Clear()
     End Sub
     Private Sub CheckBox14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox14.CheckedChanged
-        ' This fires on every toggle of the box and needs ListBox18 to be non-empty, because index
-        ' 0 is selected.
-        ListBox18.SelectedIndex = 0
+        ' This fires on every toggle of the box and selects index 0 when ListBox18 is not empty.
+        If ListBox18.Items.Count > 0 Then ListBox18.SelectedIndex = 0
     End Sub
     Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
-        ' This fires on every toggle of the box and needs ListBox2 to be non-empty, because index
-        ' 0 is selected.
-        ListBox2.SelectedIndex = 0
+        ' This fires on every toggle of the box and selects index 0 when ListBox2 is not empty.
+        If ListBox2.Items.Count > 0 Then ListBox2.SelectedIndex = 0
     End Sub
     Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button61.Click
         Dim fLocation As String = My.Application.Info.DirectoryPath & "\Files\trivia.txt"

@@ -112,6 +112,10 @@ Public Class ButtonJobsTests
             Assert.Equal({"Back again sn%"}, Saved("wb.txt"))
             bot.Click(f.Button57)
             Assert.Equal("", f.TextBox25.Text)
+            f.ListBox2.Items.Clear()
+            f.ListBox18.Items.Clear()
+            f.CheckBox4.Checked = True
+            f.CheckBox14.Checked = True
         End Using
     End Sub
 
