@@ -302,7 +302,9 @@ Partial Public Class Form1
             readerh.Close()
             readerh.Dispose()
         End If
-        ' Each file needs at least one line, because selecting index 0 on an empty list throws.
+        ' A set with a missing or empty file is not started, because selecting index 0 on an empty
+        ' list throws.
+        If ListBox19.Items.Count = 0 Or ListBox20.Items.Count = 0 Or ListBox21.Items.Count = 0 Then Exit Sub
         ListBox19.SelectedIndex = 0
         ListBox20.SelectedIndex = 0
         ListBox21.SelectedIndex = 0

@@ -532,6 +532,12 @@ Partial Public Class Form1
         If CheckBox15.Checked = True Then
             If LCase(TextBox2.Text) = LCase(ListBox20.Text) Then
                 If tbNic.Text > Nothing Then
+                    ' A new player who answers the last question is added with 0 points, so that
+                    ' the loop below scores the answer and ends the game.
+                    If ListBox19.SelectedIndex = ListBox19.Items.Count - 1 And ListBox22.FindStringExact(tbNic.Text) = -1 Then
+                        ListBox22.Items.Add(tbNic.Text)
+                        ListBox23.Items.Add("0")
+                    End If
                     Dim M As Integer
                     Do Until M = ListBox22.Items.Count
                         If tbNic.Text.ToUpper = ListBox22.Items(M).ToUpper Then
@@ -612,7 +618,7 @@ Partial Public Class Form1
                                         ' A set named N is read from Files\Nq.txt, Na.txt and
                                         ' Nh.txt in the program's folder, one entry per line. Line
                                         ' k of each file must belong to the same question. A
-                                        ' missing file only shows a message.
+                                        ' missing file shows a message and the set isn't started.
                                         If Not System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "q.txt") Then
                                             MessageBox.Show(("File Not Found"))
                                         Else
@@ -661,6 +667,7 @@ Partial Public Class Form1
                                             openc.Dispose()
                                         End If
 
+                                        If ListBox19.Items.Count = 0 Or ListBox20.Items.Count = 0 Or ListBox21.Items.Count = 0 Then Exit Sub
                                         ListBox19.SelectedIndex = 0
                                         ListBox20.SelectedIndex = 0
                                         ListBox21.SelectedIndex = 0
@@ -723,6 +730,7 @@ Partial Public Class Form1
                                         ChatRTB1.Text = "New Game: " & ListBox24.Text & " Questions."
                                         Call SendChat()
 
+                                        If ListBox19.Items.Count = 0 Or ListBox20.Items.Count = 0 Or ListBox21.Items.Count = 0 Then Exit Sub
                                         ListBox19.SelectedIndex = 0
                                         ListBox20.SelectedIndex = 0
                                         ListBox21.SelectedIndex = 0
@@ -744,7 +752,8 @@ Partial Public Class Form1
                         End If
                         M = M + 1
                     Loop
-                    ' The first correct answer from a new player adds them with 1 point.
+                    ' The first correct answer from a new player, before the last question, adds
+                    ' them with 1 point.
                     ListBox22.Items.Add(tbNic.Text)
                     ListBox23.Items.Add("1")
 

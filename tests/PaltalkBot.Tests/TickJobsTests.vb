@@ -241,6 +241,12 @@ Public Class TickJobsTests
             f.CheckBox16.Checked = True
             Assert.Equal({"Bot: Ann has 2", "Bot: Game Over", "Bot: Bob wins with 2", "Bot: New Game: two Questions.", "Bot: T1"}, bot.Tick("Ann: a2"))
             Assert.Equal(0, f.ListBox22.Items.Count)
+            Assert.Equal({"Bot: Cy has 1", "Bot: Game Over", "Bot: Cy wins with 1", "Bot: New Game: one Questions.", "Bot: Q1"}, bot.Tick("Cy: t1"))
+            File.Delete(Path.Combine(Bot.FilesDir, "twoa.txt"))
+            f.ListBox24.SelectedIndex = 1
+            Dim lines = bot.Chat().Length
+            Assert.NotNull(bot.Answer("OK", Sub() bot.DoubleClick(f.ListBox24)))
+            Assert.Equal(lines, bot.Chat().Length)
             Assert.Equal({"Bot: Trivia was turn off by Ann"}, bot.Tick("Ann: trivia off"))
             Assert.Empty(bot.Tick("Bob: hint!"))
             Assert.Empty(bot.Tick("Bob: trivia on"))
