@@ -490,10 +490,10 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' This runs on both checking and unchecking. It needs ListBox6 to hold at least one item,
-    ''' because it selects index 0 and sends that text.
+    ''' Checking the box with at least one item in ListBox6 selects index 0 and sends that text.
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        If Not CheckBox1.Checked Or ListBox6.Items.Count = 0 Then Exit Sub
         ListBox6.SelectedIndex = 0
         ChatRTB1.Text = ""
         ChatRTB1.Text = ListBox6.Text

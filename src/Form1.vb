@@ -458,12 +458,13 @@ Partial Public Class Form1
         End If
 
 
-        ' AnsAdd counts ticks as text, and the announcement is sent when it equals AnsDelay. With
-        ' AnsDelay "30", one message goes out every 30 ticks. RadioButton5 repeats the selected
-        ' message; otherwise the list rotates and wraps to the first entry.
+        ' AnsAdd counts ticks as text, and the announcement is sent when it reaches AnsDelay, a
+        ' number above 0, while ListBox6 holds an entry. With AnsDelay "30", one message goes out
+        ' every 30 ticks. RadioButton5 repeats the selected message; otherwise the list rotates and
+        ' wraps to the first entry.
         If CheckBox1.Checked = True Then
             AnsAdd.Text = CInt(AnsAdd.Text) + 1
-            If AnsAdd.Text = AnsDelay.Text Then
+            If Val(AnsDelay.Text) > 0 And CInt(AnsAdd.Text) >= Val(AnsDelay.Text) And ListBox6.Items.Count > 0 Then
                 If RadioButton5.Checked = True Then
                     ChatRTB1.Text = ""
                     ChatRTB1.Text = ListBox6.Text
@@ -855,7 +856,7 @@ Partial Public Class Form1
         ' ListBox25 entry is sent, wrapping after the last.
         If CheckBox36.Checked = True Then
             scrollertimer.Text = CInt(scrollertimer.Text) + 1
-            If scrollertimer.Text = TextBox23.Text Then
+            If Val(TextBox23.Text) > 0 And CInt(scrollertimer.Text) >= Val(TextBox23.Text) Then
                 If ListBox25.SelectedIndex = ListBox25.Items.Count - 1 Then
                     ListBox25.SelectedIndex = 0
                 Else

@@ -136,6 +136,11 @@ Public Class TickJobsTests
             Assert.Equal({"Bot: two"}, bot.Tick())
             bot.Tick()
             Assert.Equal({"Bot: Be nice and have fun in the room."}, bot.Tick())
+            Dim posted = bot.Chat().Length
+            f.CheckBox1.Checked = False
+            f.ListBox6.Items.Clear()
+            f.CheckBox1.Checked = True
+            Assert.Equal(posted, bot.Chat().Length)
         End Using
     End Sub
 
