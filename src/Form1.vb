@@ -853,10 +853,10 @@ Partial Public Class Form1
 
 
         ' Works like the announcement timer but always rotates. Every TextBox23 ticks, the next
-        ' ListBox25 entry is sent, wrapping after the last.
+        ' ListBox25 entry is sent, wrapping after the last; an empty ListBox25 sends nothing.
         If CheckBox36.Checked = True Then
             scrollertimer.Text = CInt(scrollertimer.Text) + 1
-            If Val(TextBox23.Text) > 0 And CInt(scrollertimer.Text) >= Val(TextBox23.Text) Then
+            If Val(TextBox23.Text) > 0 And CInt(scrollertimer.Text) >= Val(TextBox23.Text) And ListBox25.Items.Count > 0 Then
                 If ListBox25.SelectedIndex = ListBox25.Items.Count - 1 Then
                     ListBox25.SelectedIndex = 0
                 Else

@@ -201,6 +201,12 @@ Public Class TickJobsTests
             Assert.Equal({"Bot: second"}, bot.Tick())
             bot.Tick()
             Assert.Equal({"Bot: first"}, bot.Tick())
+            f.CheckBox24.Checked = False
+            f.CheckBox25.Checked = False
+            f.CheckBox36.Checked = False
+            f.CheckBox36.Checked = True
+            bot.Tick()
+            Assert.Empty(bot.Tick())
         End Using
     End Sub
 
