@@ -361,7 +361,7 @@ Partial Public Class Form1
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
 
         If AxWindowsMediaPlayer1.playState = WMPLib.WMPPlayState.wmppsStopped Then
-            If ListBox3.SelectedIndex = ListBox3.Items.Count - 1 Then
+            If ListBox3.SelectedIndex = ListBox3.Items.Count - 1 And ListBox3.Items.Count > 0 Then
                 ListBox3.SelectedIndex = 0
             End If
         End If

@@ -127,6 +127,7 @@ Public Class ButtonJobsTests
             Dim song As String = Path.Combine(bot.Room, "a.mp3")
             File.WriteAllText(song, "")
             bot.Click(f.Button14)
+            bot.Click(f.Button12)
             bot.Answer("Open", Sub() bot.Click(f.Play), song)
             f.ListBox3.Items.AddRange({"b.mp3", "c.mp3"})
             f.ListBox4.Items.AddRange({"/m/b.mp3", "/m/c.mp3"})
