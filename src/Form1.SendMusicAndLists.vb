@@ -140,7 +140,7 @@ Partial Public Class Form1
     ''' The inner loop runs backwards so RemoveAt never shifts an item that has not been checked
     ''' yet.
     ''' </summary>
-    Private Sub RepoveDuplicate()
+    Private Sub RemoveDuplicate()
         Dim x As Int16
         Dim n As Int16
         For n = 0 To ListBox5.Items.Count - 2
@@ -248,7 +248,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Every selection change also posts an announcement, so NextTrack, PrevisouTrack and Button14
+    ''' Every selection change also posts an announcement, so NextTrack, PreviousTrack and Button14
     ''' all announce too. "sg%" in the TextBox5 template becomes the song name, and common
     ''' extensions are stripped. For example, "Now playing sg%" with "song.mp3" gives "Now playing
     ''' song".
@@ -287,7 +287,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
-        PrevisouTrack()
+        PreviousTrack()
 
     End Sub
     ''' <summary>
@@ -312,7 +312,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub PrevisouTrack()
+    Private Sub PreviousTrack()
         Try
             ListBox4.SelectedIndex = ListBox4.SelectedIndex - 1
             ListBox3.SelectedIndex = ListBox3.SelectedIndex - 1

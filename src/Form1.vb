@@ -352,7 +352,7 @@ Partial Public Class Form1
                 For Z = 0 To ListBox5.Items.Count - 1
                     I = LCase(ListBox5.Items(Z))
                     If I = x Then
-                        Call PrevisouTrack()
+                        Call PreviousTrack()
                     End If
                 Next
             End If
