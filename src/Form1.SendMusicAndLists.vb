@@ -104,8 +104,8 @@ Partial Public Class Form1
     ''' then the child at SplitterIndex, then the text box at SendTextIndex.
     ''' </summary>
     Private Function SendTxtHnd() As IntPtr
-        Dim ExitNameHnd As Integer = SubFormHndByClassNameWithMWClassWithPartialMWCaption(ChatRoomClass, CtrlRoomSelector1.RoomName, SplitterClass, SplitterIndex)
-        Return SubFormHndByClassNameWithMWHnd(ExitNameHnd, ChatTextClass, SendTextIndex)
+        Dim SplitterHnd As IntPtr = SubFormHndByClassNameWithMWClassWithPartialMWCaption(ChatRoomClass, CtrlRoomSelector1.RoomName, SplitterClass, SplitterIndex)
+        Return SubFormHndByClassNameWithMWHnd(SplitterHnd, ChatTextClass, SendTextIndex)
     End Function
 
     ''' <summary>
@@ -114,9 +114,9 @@ Partial Public Class Form1
     ''' post an empty or stale line.
     ''' </summary>
     Private Sub SendPalTxt(ByVal EBHnd As IntPtr, ByVal RTF As String)
-        Dim rt As Integer = SendMessage(EBHnd, WM_SETTEXT, 0, RTF)
-        rt = SendMessage(EBHnd, WM_KEYDOWN, VK_Return, 0)
-        rt = SendMessage(EBHnd, WM_KEYUP, VK_Return, 0)
+        SendMessage(EBHnd, WM_SETTEXT, 0, RTF)
+        SendMessage(EBHnd, WM_KEYDOWN, VK_Return, 0)
+        SendMessage(EBHnd, WM_KEYUP, VK_Return, 0)
     End Sub
 
     ''' <summary>
