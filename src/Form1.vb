@@ -621,7 +621,7 @@ Partial Public Class Form1
                                         ' k of each file must belong to the same question. A
                                         ' missing file shows a message and the set isn't started.
                                         If Not System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "q.txt") Then
-                                            MessageBox.Show(("File Not Found"))
+                                            MessageBox.Show("File Not Found")
                                         Else
 
                                             Dim opena As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "q.txt")
@@ -637,7 +637,7 @@ Partial Public Class Form1
                                         End If
 
                                         If Not System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "a.txt") Then
-                                            MessageBox.Show(("File Not Found"))
+                                            MessageBox.Show("File Not Found")
                                         Else
 
                                             Dim openb As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "a.txt")
@@ -653,7 +653,7 @@ Partial Public Class Form1
                                         End If
 
                                         If Not System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "h.txt") Then
-                                            MessageBox.Show(("File Not Found"))
+                                            MessageBox.Show("File Not Found")
                                         Else
 
                                             Dim openc As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "h.txt")
@@ -681,7 +681,7 @@ Partial Public Class Form1
                                         ListBox21.Items.Clear()
 
                                         If Not System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "q.txt") Then
-                                            MessageBox.Show(("File Not Found"))
+                                            MessageBox.Show("File Not Found")
                                         Else
 
                                             Dim opena As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "q.txt")
@@ -697,7 +697,7 @@ Partial Public Class Form1
                                         End If
 
                                         If Not System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "a.txt") Then
-                                            MessageBox.Show(("File Not Found"))
+                                            MessageBox.Show("File Not Found")
                                         Else
 
                                             Dim openb As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "a.txt")
@@ -713,7 +713,7 @@ Partial Public Class Form1
                                         End If
 
                                         If Not System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "h.txt") Then
-                                            MessageBox.Show(("File Not Found"))
+                                            MessageBox.Show("File Not Found")
                                         Else
 
                                             Dim openc As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "h.txt")
