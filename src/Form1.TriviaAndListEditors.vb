@@ -6,6 +6,11 @@ Imports System.Drawing.Printing
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Duplicates are matched case-insensitively, so "Bob" is refused when "bob" is listed, and the
+    ''' sub exits without rewriting the file. Comparing against Nothing treats the text as an empty
+    ''' string, so the add runs only for non-empty input.
+    ''' </summary>
     Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
         Dim i As Int32
         If TextBox19.Text > Nothing Then
@@ -46,11 +51,6 @@ Partial Public Class Form1
         saveWriter.Close()
         saveWriter.Dispose()
     End Sub
-    ''' <summary>
-    ''' Duplicates are matched case-insensitively, so "Bob" is refused when "bob" is listed, and the
-    ''' sub exits without rewriting the file. Comparing against Nothing treats the text as an empty
-    ''' string, so the add runs only for non-empty input.
-    ''' </summary>
     Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click
         If ListBox15.SelectedIndex <> -1 Then
             ListBox15.Items.RemoveAt(ListBox15.SelectedIndex)
