@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "ROOM"
+#Region "Room window"
     Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As String) As Integer
     Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Byte()) As Integer
@@ -83,7 +83,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-#Region "LINES"
+#Region "Chat lines"
     ' A post is "Nick: text", a join "*** Nick has joined the room."; either may begin with a time
     ' stamp such as "[10:42:07] ".
     Private Function StripTime(ByVal line As String) As String

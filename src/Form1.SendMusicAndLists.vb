@@ -538,7 +538,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-#Region "spam botconrol"
+#Region "spam botcontrol"
     Private Sub AnsDelay_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnsDelay.TextChanged
 
     End Sub
@@ -566,7 +566,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-#Region "Bouce_Redot_Button"
+#Region "Bounce_Redot_Button"
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         AutoBounceKick()
 
