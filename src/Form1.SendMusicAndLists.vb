@@ -211,7 +211,7 @@ Partial Public Class Form1
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Dim x As Int16
 
-        Dim newreader As System.IO.StreamWriter
+        Dim newwriter As System.IO.StreamWriter
 
 
         For x = ListBox3.Items.Count - 1 To 0 Step -1
@@ -224,26 +224,26 @@ Partial Public Class Form1
 
         ' songs.txt and songsurl.txt are rewritten in full in list order, so line i of one file
         ' pairs with line i of the other.
-        newreader = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "songs.txt")
+        newwriter = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "songs.txt")
         Dim obja As Object
 
         For Each obja In ListBox3.Items
-            newreader.WriteLine(obja.ToString())
+            newwriter.WriteLine(obja.ToString())
         Next
 
-        newreader.Close()
+        newwriter.Close()
 
-        newreader.Dispose()
-        newreader = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "songsurl.txt")
+        newwriter.Dispose()
+        newwriter = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "songsurl.txt")
 
         Dim obj As Object
         For Each obj In ListBox4.Items
-            newreader.WriteLine(obj.ToString())
+            newwriter.WriteLine(obj.ToString())
         Next
 
-        newreader.Close()
+        newwriter.Close()
 
-        newreader.Dispose()
+        newwriter.Dispose()
 
     End Sub
 
@@ -388,17 +388,17 @@ Partial Public Class Form1
             Loop
             ListBox5.Items.Add(TextBox8.Text)
         End If
-        Dim newreader As System.IO.StreamWriter
+        Dim newwriter As System.IO.StreamWriter
 
-        newreader = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "admins.txt")
+        newwriter = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "admins.txt")
         Dim obj As Object
         For Each obj In ListBox5.Items
-            newreader.WriteLine(obj.ToString())
+            newwriter.WriteLine(obj.ToString())
         Next
 
-        newreader.Close()
+        newwriter.Close()
 
-        newreader.Dispose()
+        newwriter.Dispose()
     End Sub
 
     ''' <summary>
@@ -409,17 +409,17 @@ Partial Public Class Form1
         If ListBox5.SelectedIndex <> -1 Then
             ListBox5.Items.RemoveAt(ListBox5.SelectedIndex)
         End If
-        Dim newreader As System.IO.StreamWriter
+        Dim newwriter As System.IO.StreamWriter
 
-        newreader = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "admins.txt")
+        newwriter = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "admins.txt")
         Dim obj As Object
         For Each obj In ListBox5.Items
-            newreader.WriteLine(obj.ToString())
+            newwriter.WriteLine(obj.ToString())
         Next
 
-        newreader.Close()
+        newwriter.Close()
 
-        newreader.Dispose()
+        newwriter.Dispose()
     End Sub
 
     ''' <summary>
@@ -438,34 +438,34 @@ Partial Public Class Form1
             Loop
             ListBox6.Items.Add(TextBox9.Text)
         End If
-        Dim newreader As System.IO.StreamWriter
+        Dim newwriter As System.IO.StreamWriter
 
-        newreader = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "anouncer.txt")
+        newwriter = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "anouncer.txt")
         Dim obj As Object
         For Each obj In ListBox6.Items
-            newreader.WriteLine(obj.ToString())
+            newwriter.WriteLine(obj.ToString())
         Next
 
-        newreader.Close()
+        newwriter.Close()
 
-        newreader.Dispose()
+        newwriter.Dispose()
     End Sub
 
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         If ListBox6.SelectedIndex <> -1 Then
             ListBox6.Items.RemoveAt(ListBox6.SelectedIndex)
         End If
-        Dim newreader As System.IO.StreamWriter
+        Dim newwriter As System.IO.StreamWriter
 
-        newreader = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "anouncer.txt")
+        newwriter = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "anouncer.txt")
         Dim obj As Object
         For Each obj In ListBox6.Items
-            newreader.WriteLine(obj.ToString())
+            newwriter.WriteLine(obj.ToString())
         Next
 
-        newreader.Close()
+        newwriter.Close()
 
-        newreader.Dispose()
+        newwriter.Dispose()
     End Sub
 
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
@@ -498,27 +498,27 @@ Partial Public Class Form1
             ListBox8.Items.Add(TextBox11.Text)
 
         End If
-        Dim newreader As System.IO.StreamWriter
+        Dim newwriter As System.IO.StreamWriter
 
-        newreader = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "word.txt")
+        newwriter = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "word.txt")
         Dim obj As Object
         For Each obj In ListBox7.Items
-            newreader.WriteLine(obj.ToString())
+            newwriter.WriteLine(obj.ToString())
         Next
 
-        newreader.Close()
+        newwriter.Close()
 
-        newreader.Dispose()
-        Dim newreader2 As System.IO.StreamWriter
-        newreader2 = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "response.txt")
+        newwriter.Dispose()
+        Dim newwriter2 As System.IO.StreamWriter
+        newwriter2 = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "response.txt")
         Dim obj1 As Object
         For Each obj1 In ListBox8.Items
-            newreader2.WriteLine(obj1.ToString())
+            newwriter2.WriteLine(obj1.ToString())
         Next
 
-        newreader2.Close()
+        newwriter2.Close()
 
-        newreader2.Dispose()
+        newwriter2.Dispose()
     End Sub
 
     ''' <summary>
@@ -595,19 +595,19 @@ Partial Public Class Form1
             Loop
             ListBox9.Items.Add(TextBox12.Text)
         End If
-        Dim newreader As System.IO.StreamWriter
+        Dim newwriter As System.IO.StreamWriter
 
-        newreader = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "swear.txt")
+        newwriter = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "swear.txt")
         Dim obj As Object
 
         For Each obj In ListBox9.Items
 
-            newreader.WriteLine(obj.ToString())
+            newwriter.WriteLine(obj.ToString())
         Next
 
-        newreader.Close()
+        newwriter.Close()
 
-        newreader.Dispose()
+        newwriter.Dispose()
     End Sub
 
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
@@ -675,19 +675,19 @@ Partial Public Class Form1
         If ListBox9.SelectedIndex <> -1 Then
             ListBox9.Items.RemoveAt(ListBox9.SelectedIndex)
         End If
-        Dim newreader As System.IO.StreamWriter
+        Dim newwriter As System.IO.StreamWriter
 
-        newreader = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "swear.txt")
+        newwriter = New IO.StreamWriter(My.Application.Info.DirectoryPath & "\Files\" & "swear.txt")
         Dim obj As Object
 
         For Each obj In ListBox9.Items
 
-            newreader.WriteLine(obj.ToString())
+            newwriter.WriteLine(obj.ToString())
         Next
 
-        newreader.Close()
+        newwriter.Close()
 
-        newreader.Dispose()
+        newwriter.Dispose()
     End Sub
 
     Private Sub CheckBox6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox6.CheckedChanged
