@@ -107,17 +107,17 @@ Partial Public Class Form1
     End Sub
 	Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         Dim number As Integer
-        Dim Ints As String
+        Dim entry As String
         Dim I As Integer
         number = ListBox10.Items.Count - 1
         For I = 0 To number
-            Ints = ListBox10.Items.Item(I)
+            entry = ListBox10.Items.Item(I)
             ' InStr returns the match position, so any non-zero result counts as a
             ' case-insensitive substring hit. An empty search matches every item.
-            If InStr(Ints.ToLower, TextBox13.Text.ToLower) Then
+            If InStr(entry.ToLower, TextBox13.Text.ToLower) Then
                 ' Matches are appended without clearing ListBox17, so repeated searches add to the
                 ' earlier results.
-                ListBox17.Items.Add(Ints)
+                ListBox17.Items.Add(entry)
             End If
         Next I
     End Sub

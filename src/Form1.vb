@@ -221,12 +221,12 @@ Partial Public Class Form1
                                 If q = x Then
                                     ListBox13.Text = x
                                     ListBox14.SelectedIndex = ListBox13.SelectedIndex
-                                    Dim Sy As Integer = ListBox14.SelectedIndex
-                                    ListBox14.Items.RemoveAt(Sy)
+                                    Dim timeIndex As Integer = ListBox14.SelectedIndex
+                                    ListBox14.Items.RemoveAt(timeIndex)
                                     ' ListBox13 holds nicks and ListBox14 their last-seen times at
-                                    ' the same index. Removing and inserting at Sy replaces the
-                                    ' time without shifting that pairing.
-                                    ListBox14.Items.Insert(Sy, Date.Now.ToLongDateString & " " & "at" & " " & TimeOfDay)
+                                    ' the same index. Removing and inserting at timeIndex replaces
+                                    ' the time without shifting that pairing.
+                                    ListBox14.Items.Insert(timeIndex, Date.Now.ToLongDateString & " " & "at" & " " & TimeOfDay)
                                 End If
                             Next
                             ' Leaves the tick once a known user's time is updated, so the append
@@ -382,7 +382,7 @@ Partial Public Class Form1
                 Dim Z As Integer
                 songsfound.Text = ""
                 For Z = 0 To ListBox3.Items.Count - 1
-                    I = (ListBox3.Items(Z))
+                    I = ListBox3.Items(Z)
                     ' InStr returns the 1-based position or 0, so any nonzero result counts as a
                     ' case-insensitive substring match.
                     If InStr(I.ToLower, findsong.Text.ToLower) Then
@@ -548,10 +548,10 @@ Partial Public Class Form1
                             ' Scores are kept as text, so "4" becomes 5. The new value replaces
                             ' the old entry at the same index so the player pairing holds.
                             adding.Text = CInt(adding.Text) + 1
-                            Dim ob As Integer = ListBox23.SelectedIndex
+                            Dim scoreIndex As Integer = ListBox23.SelectedIndex
 
-                            ListBox23.Items.RemoveAt(ob)
-                            ListBox23.Items.Insert(ob, adding.Text)
+                            ListBox23.Items.RemoveAt(scoreIndex)
+                            ListBox23.Items.Insert(scoreIndex, adding.Text)
 
 
                             ListBox22.Text = tbNic.Text
@@ -568,13 +568,13 @@ Partial Public Class Form1
                                 Call SendChat()
 
                                 Dim hghst As Integer = 0
-                                Dim lower As Integer
+                                Dim score As Integer
 
                                 ' Each score is converted from its list text to Integer, and the
                                 ' highest starts from 0.
-                                For Each lower In ListBox23.Items
-                                    If lower > hghst Then
-                                        hghst = lower
+                                For Each score In ListBox23.Items
+                                    If score > hghst Then
+                                        hghst = score
                                     End If
                                 Next
 
@@ -805,10 +805,10 @@ Partial Public Class Form1
             If LCase(TextBox2.Text) = LCase("top!") Then
 
                 Dim hghst As Integer = 0
-                Dim lower As Integer
-                For Each lower In ListBox23.Items
-                    If lower > hghst Then
-                        hghst = lower
+                Dim score As Integer
+                For Each score In ListBox23.Items
+                    If score > hghst Then
+                        hghst = score
                     End If
                 Next
 
