@@ -624,48 +624,48 @@ Partial Public Class Form1
                                             MessageBox.Show("File Not Found")
                                         Else
 
-                                            Dim opena As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "q.txt")
+                                            Dim readerq As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "q.txt")
 
-                                            Do While opena.Peek() > -1
+                                            Do While readerq.Peek() > -1
 
-                                                ListBox19.Items.Add(opena.ReadLine())
+                                                ListBox19.Items.Add(readerq.ReadLine())
 
                                             Loop
 
-                                            opena.Close()
-                                            opena.Dispose()
+                                            readerq.Close()
+                                            readerq.Dispose()
                                         End If
 
                                         If Not System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "a.txt") Then
                                             MessageBox.Show("File Not Found")
                                         Else
 
-                                            Dim openb As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "a.txt")
+                                            Dim readera As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "a.txt")
 
-                                            Do While openb.Peek() > -1
+                                            Do While readera.Peek() > -1
 
-                                                ListBox20.Items.Add(openb.ReadLine())
+                                                ListBox20.Items.Add(readera.ReadLine())
 
                                             Loop
 
-                                            openb.Close()
-                                            openb.Dispose()
+                                            readera.Close()
+                                            readera.Dispose()
                                         End If
 
                                         If Not System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "h.txt") Then
                                             MessageBox.Show("File Not Found")
                                         Else
 
-                                            Dim openc As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "h.txt")
+                                            Dim readerh As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "h.txt")
 
-                                            Do While openc.Peek() > -1
+                                            Do While readerh.Peek() > -1
 
-                                                ListBox21.Items.Add(openc.ReadLine())
+                                                ListBox21.Items.Add(readerh.ReadLine())
 
                                             Loop
 
-                                            openc.Close()
-                                            openc.Dispose()
+                                            readerh.Close()
+                                            readerh.Dispose()
                                         End If
 
                                         If ListBox19.Items.Count = 0 Or ListBox20.Items.Count = 0 Or ListBox21.Items.Count = 0 Then Exit Sub
@@ -684,48 +684,48 @@ Partial Public Class Form1
                                             MessageBox.Show("File Not Found")
                                         Else
 
-                                            Dim opena As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "q.txt")
+                                            Dim readerq As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "q.txt")
 
-                                            Do While opena.Peek() > -1
+                                            Do While readerq.Peek() > -1
 
-                                                ListBox19.Items.Add(opena.ReadLine())
+                                                ListBox19.Items.Add(readerq.ReadLine())
 
                                             Loop
 
-                                            opena.Close()
-                                            opena.Dispose()
+                                            readerq.Close()
+                                            readerq.Dispose()
                                         End If
 
                                         If Not System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "a.txt") Then
                                             MessageBox.Show("File Not Found")
                                         Else
 
-                                            Dim openb As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "a.txt")
+                                            Dim readera As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "a.txt")
 
-                                            Do While openb.Peek() > -1
+                                            Do While readera.Peek() > -1
 
-                                                ListBox20.Items.Add(openb.ReadLine())
+                                                ListBox20.Items.Add(readera.ReadLine())
 
                                             Loop
 
-                                            openb.Close()
-                                            openb.Dispose()
+                                            readera.Close()
+                                            readera.Dispose()
                                         End If
 
                                         If Not System.IO.File.Exists(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "h.txt") Then
                                             MessageBox.Show("File Not Found")
                                         Else
 
-                                            Dim openc As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "h.txt")
+                                            Dim readerh As New System.IO.StreamReader(My.Application.Info.DirectoryPath & "\Files\" & ListBox24.Text & "h.txt")
 
-                                            Do While openc.Peek() > -1
+                                            Do While readerh.Peek() > -1
 
-                                                ListBox21.Items.Add(openc.ReadLine())
+                                                ListBox21.Items.Add(readerh.ReadLine())
 
                                             Loop
 
-                                            openc.Close()
-                                            openc.Dispose()
+                                            readerh.Close()
+                                            readerh.Dispose()
                                         End If
 
                                         ChatRTB1.Text = "New Game: " & ListBox24.Text & " Questions."
