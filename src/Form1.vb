@@ -313,9 +313,7 @@ Partial Public Class Form1
                 For Z = 0 To ListBox5.Items.Count - 1
                     I = LCase(ListBox5.Items(Z))
                     If I = x Then
-                        AxWindowsMediaPlayer1.URL = ""
-                        If ListBox3.SelectedIndex = 0 Then ListBox3_SelectedIndexChanged(ListBox3, EventArgs.Empty)
-                        If ListBox3.Items.Count > 0 Then ListBox3.SelectedIndex = 0
+                        Button14_Click(Button14, EventArgs.Empty)
                     End If
                 Next
             End If
